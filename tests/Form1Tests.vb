@@ -54,15 +54,15 @@ Public Class Form1Tests
     End Sub
 
     <Theory>
-    <InlineData(EduX86, Nothing, "Environment Detect：EV3 Education x64", True)>
-    <InlineData(EduPF, Nothing, "Environment Detect：EV3 Education x86", True)>
-    <InlineData(HomeX86, Nothing, "Environment Detect：EV3 Home x64", False)>
-    <InlineData(HomePF, Nothing, "Environment Detect：EV3 Home x86", False)>
-    <InlineData(HomeX86, EduPF, "Environment Detect：EV3 Education x86", True)>
-    <InlineData(EduPF, EduX86, "Environment Detect：EV3 Education x64", True)>
-    <InlineData(HomePF, HomeX86, "Environment Detect：EV3 Home x64", False)>
-    Public Sub LoadDetectsTheFirstInstallationFound(first As String, second As String, status As String, education As Boolean)
-        Start(If(second Is Nothing, {first}, {first, second}))
+    <InlineData("Environment Detect：EV3 Education x64", True, EduX86)>
+    <InlineData("Environment Detect：EV3 Education x86", True, EduPF)>
+    <InlineData("Environment Detect：EV3 Home x64", False, HomeX86)>
+    <InlineData("Environment Detect：EV3 Home x86", False, HomePF)>
+    <InlineData("Environment Detect：EV3 Education x86", True, HomeX86, EduPF)>
+    <InlineData("Environment Detect：EV3 Education x64", True, EduPF, EduX86)>
+    <InlineData("Environment Detect：EV3 Home x64", False, HomePF, HomeX86)>
+    Public Sub LoadDetectsTheFirstInstallationFound(status As String, education As Boolean, ParamArray installed As String())
+        Start(installed)
 
         Dim strip = CType(form.Controls.Find("StatusStrip1", True)(0), StatusStrip)
         Assert.Equal(status, strip.Items("ToolStripStatusLabel2").Text)
