@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>
 ''' Finds the installed edition at load and enables or disables developer mode by overwriting its
 ''' settings file with preset contents.
